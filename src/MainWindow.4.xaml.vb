@@ -1,0 +1,6 @@
+Imports System.Windows.Threading
+
+Partial Public Class MainWindow
+    Inherits System.Windows.Window
+
+End Class
