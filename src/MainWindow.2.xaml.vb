@@ -68,7 +68,6 @@ Partial Public Class MainWindow
 
         ElseIf Move > 0 Then
             ' Out of fuel, each held-key repeat removes 0.45 from Move instead of adding it.
-            ' Releasing the key does not start coasting, because KeyUp requires CanMoveForward.
             Move -= 0.45
             Canvas.SetLeft(SpeedsterStackPanel, StackPanelLeft - Move)
 
@@ -155,7 +154,7 @@ Partial Public Class MainWindow
     End Sub
 
     Private Sub MainWindow_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
-        If e.Key = Key.Right AndAlso CanMoveForward Then
+        If e.Key = Key.Right Then
             Decelerator()
         End If
     End Sub
