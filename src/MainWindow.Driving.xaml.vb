@@ -1,3 +1,6 @@
+Imports System
+Imports System.Media
+Imports System.Timers
 Imports System.Windows
 Imports System.Windows.Controls
 Imports System.Windows.Input

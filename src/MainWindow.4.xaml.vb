@@ -1,6 +1,0 @@
-Imports System.Windows.Threading
-
-Partial Public Class MainWindow
-    Inherits System.Windows.Window
-
-End Class
