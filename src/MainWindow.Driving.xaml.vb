@@ -113,8 +113,7 @@ Partial Public Class MainWindow
             FuelGaugeNeedle.RenderTransform = FuelNeedleRotateTr
             ' The warning starts past 80 degrees, well before the tank is empty at 147.
             If FuelEmptyStoryboard AndAlso FuelNeedleRotateTr.Angle > 80 Then
-                Dim ResourceStoryboard = DirectCast(Resources("TankEmpty"), Storyboard)
-                ResourceStoryboard.Begin(Me)
+                DirectCast(Resources("TankEmpty"), Storyboard).Begin(Me)
                 FuelEmptyStoryboard = False
             End If
         Else
@@ -172,26 +171,17 @@ Partial Public Class MainWindow
     End Sub
     Private Sub Decelerator()
         IsDecelerating = True
-        Dim decelerationIncrementsPerSecond As Double
-        Dim moveIncrementsPerSecond As Double = Move * 6 / MaxMove
-        decelerationIncrementsPerSecond = moveIncrementsPerSecond * 10
         ' Move cancels out here: Move / (Move * 60 / MaxMove) = MaxMove / 60. Coasting from full
         ' speed therefore takes 60 ticks (6 s at 100 ms), and from half speed 30 ticks.
-        deceleration = Move / decelerationIncrementsPerSecond
+        deceleration = Move / (Move * 6 / MaxMove * 10)
 
-        Dim SpeedoNeedleRotateTrAngleIncrementsPerSecond As Double
-        Dim SpeedoNeedleRotateTrAngle As Double = SpeedoNeedleRotateTr.Angle * 6 / 270
-        SpeedoNeedleRotateTrAngleIncrementsPerSecond = SpeedoNeedleRotateTrAngle * 10
         ' The same pattern gives 270 / 60 = 4.5 degrees per tick, whatever angle the needle starts
         ' from.
-        SpeedoNeedleToZero = SpeedoNeedleRotateTr.Angle / SpeedoNeedleRotateTrAngleIncrementsPerSecond
+        SpeedoNeedleToZero = SpeedoNeedleRotateTr.Angle / (SpeedoNeedleRotateTr.Angle * 6 / 270 * 10)
 
 
-        Dim WheelsRotationIncrementsPerSecond As Double
-        Dim WheelsRotationSpeedTimeIncrement As Double = WheelsRotation * 6 / MaxWheelsRotation
-        WheelsRotationIncrementsPerSecond = WheelsRotationSpeedTimeIncrement * 10
         ' Likewise MaxWheelsRotation / 60 per tick, so the wheels slow on the same 60-tick scale.
-        WheelsRotationToZero = WheelsRotation / WheelsRotationIncrementsPerSecond
+        WheelsRotationToZero = WheelsRotation / (WheelsRotation * 6 / MaxWheelsRotation * 10)
 
         DecelerateTimer.Start()
     End Sub
