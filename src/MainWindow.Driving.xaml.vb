@@ -23,7 +23,7 @@ Partial Public Class MainWindow
     ''' <summary>
     ''' True until TankEmpty has started, so key repeats do not restart the warning.
     ''' </summary>
-    Dim FuelEmptyStoryboard As Boolean = True
+    Dim CanStartTankEmpty As Boolean = True
 
     Public Sub New()
         InitializeComponent()
@@ -112,9 +112,9 @@ Partial Public Class MainWindow
             FuelNeedleRotateTr.Angle = Math.Abs(Canvas.GetLeft(SpeedsterStackPanel) * FuelChange)
             FuelGaugeNeedle.RenderTransform = FuelNeedleRotateTr
             ' The warning starts past 80 degrees, well before the tank is empty at 147.
-            If FuelEmptyStoryboard AndAlso FuelNeedleRotateTr.Angle > 80 Then
+            If CanStartTankEmpty AndAlso FuelNeedleRotateTr.Angle > 80 Then
                 DirectCast(Resources("TankEmpty"), Storyboard).Begin(Me)
-                FuelEmptyStoryboard = False
+                CanStartTankEmpty = False
             End If
         Else
             CanMoveForward = False
